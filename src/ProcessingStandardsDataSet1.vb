@@ -1,0 +1,3 @@
+Partial Class ProcessingStandardsDataSet
+
+End Class
