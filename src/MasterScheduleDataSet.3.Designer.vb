@@ -205,10 +205,7 @@ Partial Public Class MasterScheduleDataSet
             xs.Add(dsSchema)
             Return type
         End Function
-        
-        Private Sub MasterScheduleColumnDataTable_MasterScheduleColumnRowChanging(ByVal sender As Object, ByVal e As MasterScheduleColumnRowChangeEvent) Handles Me.MasterScheduleColumnRowChanging
-            
-        End Sub
+
     End Class
     
     <Global.System.Serializable(),  _

@@ -399,6 +399,21 @@ Partial Public Class MasterScheduleDataSet
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MasterScheduleRowChangeEventHandler(ByVal sender As Object, ByVal e As MasterScheduleRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MasterScheduleColumnRowChangeEventHandler(ByVal sender As Object, ByVal e As MasterScheduleColumnRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub ScheduleResourceRowChangeEventHandler(ByVal sender As Object, ByVal e As ScheduleResourceRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub AppointmentRowChangeEventHandler(ByVal sender As Object, ByVal e As AppointmentRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MasterScheduleUpdateHistoryRowChangeEventHandler(ByVal sender As Object, ByVal e As MasterScheduleUpdateHistoryRowChangeEvent)
+    
     Public Sub FillMasterScheduleDataByClinicId(ByVal ClinicID As Global.System.Guid)
         Dim masterScheduleAdapter As New MasterScheduleDataSetTableAdapters.MasterScheduleTableAdapter()
         Dim masterScheduleColumnAdapter As New MasterScheduleDataSetTableAdapters.MasterScheduleColumnTableAdapter()
