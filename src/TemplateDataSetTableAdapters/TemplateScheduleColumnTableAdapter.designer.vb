@@ -175,14 +175,14 @@ Namespace TemplateDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT ID, TS_Id, SR_ID, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt FROM dbo."& _ 
-                "TemplateScheduleColumn"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE TS_ID in ( select TS_ID from Templ"& _ 
+                "TemplateScheduleColumn"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE TS_ID in ( select Id from Templ"& _ 
                 "ateSchedule where Cln_ID = @ClinicID )"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ClinicID", Global.System.Data.SqlDbType.UniqueIdentifier, 16, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT ID, InsertDt, InsertStfpID, ModifyDt, ModifyStfpID, SR_ID, TS_Id FROM Temp"& _ 
-                "lateScheduleColumn WHERE (TS_Id = (SELECT TemplateScheduleColumn.TS_Id FROM Temp"& _ 
+                "lateScheduleColumn WHERE (TS_Id = (SELECT Id FROM Temp"& _ 
                 "lateSchedule WHERE (Id = @TemplateID)))"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TemplateID", Global.System.Data.SqlDbType.UniqueIdentifier, 16, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
