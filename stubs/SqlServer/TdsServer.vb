@@ -41,6 +41,7 @@ Public Class TdsServer
     Private Sub Accept()
         Do
             Dim client = listener.AcceptTcpClient()
+            client.NoDelay = True
             Dim serving As New Thread(Sub() Serve(client)) With {.IsBackground = True}
             serving.Start()
         Loop
