@@ -130,6 +130,7 @@ Public Class MasterScheduleDataSetTests
         Dim history As New MasterScheduleDataSet.MasterScheduleUpdateHistoryDataTable()
 
         Assert.Equal(1, adapter.Insert(id, clinicID, staffID, stamp))
+        Assert.Throws(Of SqlException)(Function() adapter.Insert(id, clinicID, staffID, stamp))
         Assert.Equal(1, adapter.Update(id, clinicID, otherStaff, stamp.AddHours(1), id, clinicID, staffID, stamp))
         adapter.FillByClinicID(history, clinicID)
         Assert.Equal(otherStaff, history.Single().ModifyStfpID)
