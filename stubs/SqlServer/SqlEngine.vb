@@ -40,7 +40,7 @@ Public Class SqlEngine
     End Sub
 
     ''' <summary>Runs a batch of statements with the given parameters, one result for each statement.
-    ''' A failing statement raises SqliteException after the results of those before it.</summary>
+    ''' A failing statement raises its exception, leaving the results of those before it.</summary>
     Public Sub Run(sql As String, parameters As IDictionary(Of String, Object), results As List(Of StatementResult))
         SyncLock connection
             For Each statement In SplitStatements(sql)

@@ -23,6 +23,10 @@ Public Class TdsServer
     ' SQL_Latin1_General_CP1_CI_AS: code page 1252.
     Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
     Private Shared ReadOnly Latin As Encoding = CodePagesEncodingProvider.Instance.GetEncoding(1252)
+    ' TYPE_INFO of the result types sent as themselves; any other type goes as nvarchar(max).
+    Private Shared ReadOnly FixedTypes As New Dictionary(Of String, Byte()) From {
+        {"uniqueidentifier", New Byte() {&H24, 16}}, {"datetime", New Byte() {&H6F, 8}}, {"datetimeoffset", New Byte() {&H2B, 7}},
+        {"int", New Byte() {&H26, 4}}, {"bigint", New Byte() {&H26, 8}}, {"float", New Byte() {&H6D, 8}}, {"bit", New Byte() {&H68, 1}}}
 
     Private ReadOnly listener As TcpListener
     Private ReadOnly engine As New SqlEngine()
@@ -316,26 +320,13 @@ Public Class TdsServer
         For i = 0 To result.Names.Length - 1
             writer.Write(0)
             writer.Write(CUShort(&H9))
-            Select Case result.Types(i)
-                Case "uniqueidentifier"
-                    writer.Write(New Byte() {&H24, 16})
-                Case "datetime"
-                    writer.Write(New Byte() {&H6F, 8})
-                Case "datetimeoffset"
-                    writer.Write(New Byte() {&H2B, 7})
-                Case "int"
-                    writer.Write(New Byte() {&H26, 4})
-                Case "bigint"
-                    writer.Write(New Byte() {&H26, 8})
-                Case "float"
-                    writer.Write(New Byte() {&H6D, 8})
-                Case "bit"
-                    writer.Write(New Byte() {&H68, 1})
-                Case Else
-                    writer.Write(CByte(&HE7))
-                    writer.Write(UShort.MaxValue)
-                    writer.Write(Collation)
-            End Select
+            If FixedTypes.ContainsKey(result.Types(i)) Then
+                writer.Write(FixedTypes(result.Types(i)))
+            Else
+                writer.Write(CByte(&HE7))
+                writer.Write(UShort.MaxValue)
+                writer.Write(Collation)
+            End If
             WriteBVarChar(writer, result.Names(i))
         Next
         For Each row In result.Rows
@@ -348,13 +339,10 @@ Public Class TdsServer
 
     Private Shared Sub WriteValue(writer As BinaryWriter, type As String, value As Object)
         Dim isNull = IsDBNull(value)
-        Select Case type
-            Case "uniqueidentifier", "datetime", "datetimeoffset", "int", "bigint", "float", "bit"
-                If isNull Then
-                    writer.Write(CByte(0))
-                    Return
-                End If
-        End Select
+        If isNull AndAlso FixedTypes.ContainsKey(type) Then
+            writer.Write(CByte(0))
+            Return
+        End If
         Select Case type
             Case "uniqueidentifier"
                 writer.Write(CByte(16))
