@@ -205,7 +205,7 @@ Partial Public Class MasterScheduleDataSet
             xs.Add(dsSchema)
             Return type
         End Function
-
+        
     End Class
     
     <Global.System.Serializable(),  _
