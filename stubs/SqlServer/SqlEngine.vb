@@ -205,6 +205,7 @@ Public Class SqlEngine
     ''' <summary>Rewrites the T-SQL that SQLite lacks, outside string literals.</summary>
     Private Shared Function Translate(sql As String) As String
         Dim parts = Regex.Split(sql, "('(?:[^']|'')*')")
+        Dim createsTable = Regex.IsMatch(sql, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase)
         For i = 0 To parts.Length - 1 Step 2
             Dim part = parts(i)
             part = Regex.Replace(part, "\[dbo\]\.|\bdbo\.", "", RegexOptions.IgnoreCase)
@@ -214,7 +215,7 @@ Public Class SqlEngine
             If i > 0 Then part = Regex.Replace(part, "^\s*\+", " ||")
             If i < parts.Length - 1 Then part = Regex.Replace(part, "\+\s*$", "|| ")
             If i < parts.Length - 1 Then part = Regex.Replace(part, "\bN$", "")
-            If Regex.IsMatch(sql, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase) Then
+            If createsTable Then
                 part = Regex.Replace(part, "\(\s*max\s*\)", "", RegexOptions.IgnoreCase)
                 part = Regex.Replace(part, "\b(n?(?:var)?char|n?text|uniqueidentifier)\b(\s*\(\s*\d+\s*\))?", "$0 COLLATE SQLTEXT", RegexOptions.IgnoreCase)
                 part = Regex.Replace(part, "\bdatetimeoffset\b(\s*\(\s*\d\s*\))?", "$0 COLLATE SQLDTO", RegexOptions.IgnoreCase)
