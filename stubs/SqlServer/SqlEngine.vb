@@ -205,7 +205,7 @@ Public Class SqlEngine
     ''' <summary>Rewrites the T-SQL that SQLite lacks, outside string literals.</summary>
     Private Shared Function Translate(sql As String) As String
         Dim parts = Regex.Split(sql, "('(?:[^']|'')*')")
-        Dim createsTable = Regex.IsMatch(sql, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase)
+        Dim createsTable = Regex.IsMatch(sql, "^(\s*--.*\n)*\s*CREATE\s+TABLE", RegexOptions.IgnoreCase)
         For i = 0 To parts.Length - 1 Step 2
             Dim part = parts(i)
             part = Regex.Replace(part, "\[dbo\]\.|\bdbo\.", "", RegexOptions.IgnoreCase)
