@@ -50,6 +50,7 @@ Public Class SqlEngine
     End Sub
 
     Private Function Execute(statement As String, parameters As IDictionary(Of String, Object)) As StatementResult
+        statement = Regex.Replace(statement, "^(\s*--.*\n)*", "")
         Dim identity = Regex.Match(statement, "\[?(\w+)\]?\s+int\s+IDENTITY\s*\(\s*1\s*,\s*1\s*\)(\s+NOT\s+NULL)?", RegexOptions.IgnoreCase)
         If identity.Success Then statement = statement.Remove(identity.Index, identity.Length).Insert(identity.Index, identity.Groups(1).Value & " int")
         Dim sql = Translate(statement)
@@ -205,7 +206,7 @@ Public Class SqlEngine
     ''' <summary>Rewrites the T-SQL that SQLite lacks, outside string literals.</summary>
     Private Shared Function Translate(sql As String) As String
         Dim parts = Regex.Split(sql, "('(?:[^']|'')*')")
-        Dim createsTable = Regex.IsMatch(sql, "^(\s*--.*\n)*\s*CREATE\s+TABLE", RegexOptions.IgnoreCase)
+        Dim createsTable = Regex.IsMatch(sql, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase)
         For i = 0 To parts.Length - 1 Step 2
             Dim part = parts(i)
             part = Regex.Replace(part, "\[dbo\]\.|\bdbo\.", "", RegexOptions.IgnoreCase)
