@@ -15,17 +15,17 @@ CREATE TABLE [dbo].[MasterSchedule] (
 
 CREATE TABLE [dbo].[MasterScheduleColumn] (
     [ID] uniqueidentifier NOT NULL PRIMARY KEY,
-    [MS_Id] uniqueidentifier NOT NULL,
+    [MS_Id] uniqueidentifier NOT NULL CONSTRAINT [FK_MasterScheduleColumn_MasterSchedule] REFERENCES [dbo].[MasterSchedule] ([Id]),
     [InsertStfpID] uniqueidentifier NOT NULL,
     [InsertDt] datetime NOT NULL,
-    [SR_ID] int NOT NULL,
+    [SR_ID] int NOT NULL CONSTRAINT [FK_MasterScheduleColumn_ScheduleResource] REFERENCES [dbo].[ScheduleResource] ([Resource_Id]),
     [ModifyStfpID] uniqueidentifier NOT NULL,
     [ModifyDt] datetime NOT NULL
 );
 
 CREATE TABLE [dbo].[ScheduleResource] (
     [ID] uniqueidentifier NOT NULL PRIMARY KEY,
-    [Resource_Id] int IDENTITY(1,1) NOT NULL,
+    [Resource_Id] int IDENTITY(1,1) NOT NULL UNIQUE,
     [DisplayText] varchar(50) NULL,
     [StfP_ID] uniqueidentifier NULL,
     [AppointmentTypeCd] char(4) NULL,

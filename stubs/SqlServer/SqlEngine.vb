@@ -29,7 +29,7 @@ Public Class SqlEngine
     Private ReadOnly connection As SqliteConnection
 
     Public Sub New()
-        connection = New SqliteConnection("Data Source=:memory:")
+        connection = New SqliteConnection("Data Source=:memory:;Foreign Keys=True")
         connection.Open()
         connection.CreateCollation("SQLTEXT", Function(a, b) String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase))
         connection.CreateCollation("SQLDTO", Function(a, b) String.CompareOrdinal(Left(a, StoredDate.Length), Left(b, StoredDate.Length)))

@@ -108,6 +108,22 @@ Public Class MasterScheduleDataSetTests
     End Sub
 
     <Fact>
+    Public Sub SaveMasterScheduleDataSetSavesANewResourceBeforeTheColumnOnIt()
+        Dim clinicID = Guid.NewGuid()
+        SaveClinic(clinicID)
+        Dim ds As New MasterScheduleDataSet()
+        ds.FillMasterScheduleDataByClinicId(clinicID)
+        Dim added = ds.ScheduleResource.AddScheduleResourceRow(Guid.NewGuid(), "Room C", staffID, Nothing, Nothing, staffID, stamp, staffID, stamp, clinicID, 0)
+        AddSchedule(ds, clinicID, added, 3)
+        ds.SaveMasterScheduleDataSet()
+
+        Dim loaded As New MasterScheduleDataSet()
+        loaded.FillMasterScheduleDataByClinicId(clinicID)
+
+        Assert.Equal({"Room A", "Room A", "Room C"}, loaded.MasterScheduleColumn.Select(Function(row) row.DisplayText).OrderBy(Function(text) text))
+    End Sub
+
+    <Fact>
     Public Sub ScheduleResourceGetDataByClinicIDCountsUsageBeforeToday()
         Dim clinicID = Guid.NewGuid()
         SaveClinic(clinicID)
