@@ -23,6 +23,7 @@ Partial Class TemplateDataset
 
         TemplateScheduleTA.FillByTemplateID(Me.TemplateSchedule, templateID)
         TemplateScheduleColumnTA.FillByTemplateID(Me.TemplateScheduleColumn, templateID)
+        TemplateAppointmentTA.FillByTemplateID(Me.TemplateAppointment, templateID)
 
     End Sub
 

@@ -36,7 +36,7 @@ Public Class TemplateDatasetTests
     End Sub
 
     <Fact>
-    Public Sub FillTemplateByTemplateIDLoadsOneTemplateAndItsColumns()
+    Public Sub FillTemplateByTemplateIDLoadsOneTemplateWithItsColumnsAndAppointments()
         Dim clinicID = Guid.NewGuid()
         SaveNewTemplate(clinicID)
         Dim saved = SaveNewTemplate(clinicID)
@@ -46,6 +46,7 @@ Public Class TemplateDatasetTests
 
         Assert.Equal(saved.TemplateSchedule(0).ItemArray, loaded.TemplateSchedule.Single().ItemArray)
         Assert.Equal(saved.TemplateScheduleColumn.Select(Function(row) row.ItemArray), loaded.TemplateScheduleColumn.OrderBy(Function(row) row.SR_ID).Select(Function(row) row.ItemArray))
+        Assert.Equal(saved.TemplateAppointment.Select(Function(row) row.ItemArray), loaded.TemplateAppointment.OrderBy(Function(row) row.StartTime).Select(Function(row) row.ItemArray))
     End Sub
 
     <Fact>
