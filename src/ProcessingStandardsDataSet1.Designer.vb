@@ -1571,9 +1571,9 @@ Partial Public Class ProcessingStandardsDataSet
     
     Public Sub Fill()
         Dim psta = New Global.TALMEBEX.Services.SystemAdminScheduler.Datasets.ProcessingStandardsDataSetTableAdapters.ProcessingStandardTableAdapter
-        Dim ptestca = New Global.TALMEBEX.Services.SystemAdminScheduler.Datasets.ProcessingStandardsDataSetTableAdapters.ProcessingStandardCategoryTableAdapter
+        Dim pcta = New Global.TALMEBEX.Services.SystemAdminScheduler.Datasets.ProcessingStandardsDataSetTableAdapters.ProcessingStandardCategoryTableAdapter
         psta.Fill(Me.ProcessingStandard)
-        ptestca.Fill(Me.ProcessingStandardCategory)
+        pcta.Fill(Me.ProcessingStandardCategory)
     End Sub
 
     Public Overridable Sub SaveProcessingStandardsDataSet()
